@@ -1,6 +1,5 @@
 Imports AgendaEletronica.Windows.VB
 
-
 Public Class FrmAgendaTests
     <Fact>
     Public Sub FrmAgendaMostradoAbreALista()
