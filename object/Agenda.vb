@@ -3,9 +3,10 @@
 ''' </summary>
 Public Class Agenda
     ''' <summary>
-    ''' A lista que o ListBox de frmLista usa como DataSource.
+    ''' A lista que o ListBox de frmLista usa como DataSource. Uma BindingList avisa o ListBox das
+    ''' remoções, para que ele não selecione uma posição que já não existe.
     ''' </summary>
-    Public ReadOnly Property Itens As New List(Of ItemAgenda)
+    Public ReadOnly Property Itens As New System.ComponentModel.BindingList(Of ItemAgenda)
 
     Public Sub CadastrarItem(ByVal objItemAgenda As ItemAgenda)
         Itens.Add(objItemAgenda)

@@ -97,9 +97,9 @@ Public Class frmLista
 
     ''' <summary>
     ''' The list is filled only here and after a removal, so changes made in the detail forms appear
-    ''' when this form gets focus again.
+    ''' when this form gets focus or is activated again (an MDI child under Mono gets only Activated).
     ''' </summary>
-    Private Sub frmLista_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
+    Private Sub frmLista_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter, Me.Activated
         PopularListBox()
     End Sub
 
