@@ -97,7 +97,8 @@ Public Class frmLista
 
     ''' <summary>
     ''' The list is filled only here and after a removal, so changes made in the detail forms appear
-    ''' when this form gets focus or is activated again (an MDI child under Mono gets only Activated).
+    ''' when this form gets focus or is activated again (a form with no MDI parent, and an MDI child
+    ''' under Mono, get only Activated).
     ''' </summary>
     Private Sub frmLista_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter, Me.Activated
         PopularListBox()

@@ -78,6 +78,14 @@ Public Class FrmListaTests
     Public Sub ListaMostraOsItensPeloNome()
         Mostrar(objContato, objEstabelecimento)
         Assert.Equal({"Ana", "Padaria"}, NomesNaLista())
+
+        ' Sem MdiParent a lista se enche quando a janela é ativada. No Xvfb sem gerenciador de
+        ' janelas nada ativa uma janela avulsa, então o teste a ativa como ele faria.
+        Using frmAvulsa As New frmLista(frm.Agenda)
+            frmAvulsa.Show()
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmAvulsa, {EventArgs.Empty})
+            Assert.Equal(2, Controle(Of ListBox)(frmAvulsa, "lbDados").Items.Count)
+        End Using
     End Sub
 
     <Fact>
