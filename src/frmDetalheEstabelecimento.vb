@@ -13,7 +13,7 @@ Public Class frmDetalheEstabelecimento
     Private _estabelecimento As Estabelecimento
 
     ''' <summary>
-    ''' Construtor de Cadstro.
+    ''' Construtor de Cadastro.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
@@ -49,9 +49,9 @@ Public Class frmDetalheEstabelecimento
         End If
 
         'Atualizo os atributos do objeto
-        Me.DetalheEstabelecimento.Nome = txtNome.Text
         ' When editing, this changes the caller's object directly, so the book keeps the edits
         ' without adding it again.
+        Me.DetalheEstabelecimento.Nome = txtNome.Text
         Me.DetalheEstabelecimento.Email = txtEmail.Text
         Me.DetalheEstabelecimento.Telefone = txtTelefone.Text
         Me.DetalheEstabelecimento.HomePage = txtHomePage.Text
